@@ -48,7 +48,7 @@ Partial Public Class Quiz
     '   CommandButton du poste 3, éponyme de Sauvegarde 
     Private Sub savequiz()
         ' transfert des images 
-        Dim dirnim As String = DirNamequiz & "\" & FileSansExtquiz & "_images"
+        Dim dirnim As String = DirNamequiz & Path.DirectorySeparatorChar & FileSansExtquiz & "_images"
         If Not Directory.Exists(dirnim) Then MkDir(dirnim)
         Dim pNameim As String
         ' Indices 1 to 10 are used, so imfull, imnameext and imname need at least 11 slots; slot 0
@@ -60,7 +60,7 @@ Partial Public Class Quiz
                 ' Indices below 10 get a leading zero so names sort in question order. Question 3
                 ' of "quiz" with extension "png" becomes "03-quiz.png", and question 10 becomes
                 ' "10-quiz.png".
-                If i < 10 Then pNameim = dirnim & "\" & "0" & i.ToString & "-" & FileSansExtquiz & "." & imnameext(i) Else pNameim = dirnim & "\" & i.ToString & "-" & FileSansExtquiz & "." & imnameext(i)
+                If i < 10 Then pNameim = dirnim & Path.DirectorySeparatorChar & "0" & i.ToString & "-" & FileSansExtquiz & "." & imnameext(i) Else pNameim = dirnim & Path.DirectorySeparatorChar & i.ToString & "-" & FileSansExtquiz & "." & imnameext(i)
                 imname(i) = pNameim
                 Try
                     FileCopy(imfull(i), pNameim)
@@ -219,7 +219,7 @@ Partial Public Class Quiz
             ' This line is written for every question, even one without a picture. Then
             ' imnameext(i) is empty and the line ends with a bare dot, as in "...\03-quiz.". The
             ' name must stay identical to pNameim built in the copy loop.
-            If i < 10 Then sw.WriteLine(DirNamequiz & "\" & FileSansExtquiz & "_images" & "\" & "0" & i.ToString & "-" & FileSansExtquiz & "." & imnameext(i)) Else sw.WriteLine(DirNamequiz & "\" & FileSansExtquiz & "_images" & "\" & i.ToString & "-" & FileSansExtquiz & "." & imnameext(i)) ' stocke le path de tous les jpg 
+            If i < 10 Then sw.WriteLine(DirNamequiz & Path.DirectorySeparatorChar & FileSansExtquiz & "_images" & Path.DirectorySeparatorChar & "0" & i.ToString & "-" & FileSansExtquiz & "." & imnameext(i)) Else sw.WriteLine(DirNamequiz & Path.DirectorySeparatorChar & FileSansExtquiz & "_images" & Path.DirectorySeparatorChar & i.ToString & "-" & FileSansExtquiz & "." & imnameext(i)) ' stocke le path de tous les jpg 
 
         Next i
         ' Pour link avec les images pour anciennes versions

@@ -245,7 +245,7 @@ Partial Public Class Quiz
         ' Images are always taken from the "_images" folder beside the quiz file. For example,
         ' "D:\q\test.quiz" with the name "a.jpg" gives "D:\q\test_images\a.jpg".
         For o = 1 To 10 Step 1
-            imname(o) = "" + DirName + "\" + FileSansExt + "_images\" + imnameseul(o) + ""
+            imname(o) = "" + DirName + Path.DirectorySeparatorChar + FileSansExt + "_images" + Path.DirectorySeparatorChar + imnameseul(o) + ""
             imfull(o) = imname(o)
             ' The rebuilt path is never empty, so every slot is marked as having an image.
             If imfull(o) <> "" Then
@@ -253,7 +253,7 @@ Partial Public Class Quiz
             End If
         Next
         reader.Close()
-        dir = "" + DirName + "\" + FileSansExt + "_images"
+        dir = "" + DirName + Path.DirectorySeparatorChar + FileSansExt + "_images"
         ' A missing or unreadable image is silently skipped and leaves the previous picture in
         ' place. Image.FromFile keeps the file locked until the image is disposed.
         Try

@@ -89,4 +89,75 @@ Friend Module Outils
             Declencher(image, "OnClick", EventArgs.Empty)
         End Using
     End Sub
+
+    Friend Const Titre As String = "La Révolution française : l'été 1789 à Paris"
+
+    ''' <summary>Un contrôle du formulaire par son nom, comme TB_Q3R2 ou PB_Q7.</summary>
+    Friend Function Champ(f As Quiz, nom As String) As Control
+        Return f.Controls.Find(nom, True)(0)
+    End Function
+
+    ''' <summary>Le bouton de la réponse a de la question n : RBQ1_a, puis RadioButton(4n-3-a).</summary>
+    Friend Function Bouton(f As Quiz, n As Integer, a As Integer) As RadioButton
+        Return Champ(f, If(n = 1, "RBQ1_" & a, "RadioButton" & (4 * n - 3 - a)))
+    End Function
+
+    ''' <summary>La zone de texte de la question n (a = 0) ou de sa réponse a.</summary>
+    Friend Function Zone(f As Quiz, n As Integer, a As Integer) As TextBox
+        Return Champ(f, "TB_Q" & n & If(a = 0, "", "R" & a))
+    End Function
+
+    ''' <summary>Le texte de la question n (a = 0) ou de sa réponse a dans le quiz des tests.</summary>
+    Friend Function Texte(n As Integer, a As Integer) As String
+        Return If(a = 0, "Qu'a-t-on vu en " & n & " ?", "Réponse " & n & "." & a)
+    End Function
+
+    ''' <summary>La réponse cochée à la question n dans le quiz des tests.</summary>
+    Friend Function Bonne(n As Integer) As Integer
+        Return n Mod 4 + 1
+    End Function
+
+    ''' <summary>Remplit l'en-tête et les dix questions, et coche une réponse par question.</summary>
+    Friend Sub Remplir(f As Quiz)
+        f.TB_NOM.Text = "Mme Dupré"
+        f.TB_ETAB.Text = "Collège Jean Moulin"
+        f.TB_VILLE.Text = "Lyon, France"
+        f.CB_mat.SelectedItem = "Arts"
+        f.NUD_classe.Value = 4
+        f.TB_Titre.Text = Titre
+        For n = 1 To 10
+            For a = 0 To 4 : Zone(f, n, a).Text = Texte(n, a) : Next
+            Bouton(f, n, Bonne(n)).PerformClick()
+        Next
+    End Sub
+
+    ''' <summary>Les lignes du .quiz de ce contenu, dans l'ordre où savequiz les écrit.</summary>
+    Friend Function Lignes(dossier As String, nom As String, matiere As String, extensions As String()) As List(Of String)
+        Dim l As New List(Of String) From {"Mme Dupré", "Collège Jean Moulin", "Lyon, France", matiere, "4", Titre}
+        For a = 0 To 4
+            For n = 1 To 10 : l.Add(Texte(n, a)) : Next
+        Next
+        For n = 1 To 10 : l.Add(Bonne(n).ToString()) : Next
+        Dim noms = Enumerable.Range(1, 10).Select(Function(n) n.ToString("00") & "-" & nom & "." & extensions(n - 1)).ToList()
+        l.AddRange(noms.Select(Function(x) Path.Combine(dossier, nom & "_images", x)))
+        l.AddRange(noms)
+        l.AddRange(extensions)
+        Return l
+    End Function
+
+    ''' <summary>Écrit un quiz complet, avec pour chaque question n une image de 100 + n px de
+    ''' large dans nom_images, et rend le chemin du .quiz.</summary>
+    Friend Function EcrireQuiz(dossier As String, nom As String, matiere As String) As String
+        Directory.CreateDirectory(Path.Combine(dossier, nom & "_images"))
+        For n = 1 To 10
+            Image(Path.Combine(dossier, nom & "_images", n.ToString("00") & "-" & nom & ".png"), 100 + n, 50)
+        Next
+        Dim chemin = Path.Combine(dossier, nom & ".quiz")
+        File.WriteAllLines(chemin, Lignes(dossier, nom, matiere, Enumerable.Repeat("png", 10).ToArray()))
+        Return chemin
+    End Function
+
+    Friend Sub Ouvrir(f As Quiz, chemin As String)
+        Using r As New Repondeur(chemin) : f.btn_load.PerformClick() : End Using
+    End Sub
 End Module
