@@ -362,8 +362,8 @@ Partial Public Class Quiz
 
             Dim _UserName As String = "expediteur"
             Dim _Password As String = "VOTRE_MOT_DE_PASSE"
-            Dim _Port As Integer = 587
-            Dim _Host As String = "smtp.gmail.com"
+            Dim _Port As Integer = If(Environment.GetEnvironmentVariable("QUIZ_SMTP_PORT"), "587")
+            Dim _Host As String = If(Environment.GetEnvironmentVariable("QUIZ_SMTP_HOST"), "smtp.gmail.com")
             Dim Attachments = New List(Of String)()
             ' Each slot is added and then overwritten. Index 0 is the saved quiz file and indexes
             ' 1–10 match images 1–10, for 11 attachments in all.
