@@ -15,10 +15,7 @@ Public Class ServeurSmtp
     Private ReadOnly serveur As Process
 
     Public Sub New()
-        Dim libre As New TcpListener(IPAddress.Loopback, 0)
-        libre.Start()
-        Port = DirectCast(libre.LocalEndpoint, IPEndPoint).Port
-        libre.Stop()
+        Port = PortLibre()
         Dim racine = AppDomain.CurrentDomain.BaseDirectory
         While Not Directory.Exists(Path.Combine(racine, "stubs")) : racine = Path.GetDirectoryName(racine.TrimEnd("/"c)) : End While
         serveur = Process.Start("bash", String.Join(" ", Path.Combine(racine, "stubs", "serveur-smtp.sh"), Port, Courrier))
@@ -30,6 +27,14 @@ Public Class ServeurSmtp
             End Try
         Next
     End Sub
+
+    ''' <summary>Un port de 127.0.0.1 où rien n'écoute.</summary>
+    Friend Shared Function PortLibre() As Integer
+        Dim libre As New TcpListener(IPAddress.Loopback, 0)
+        libre.Start()
+        PortLibre = DirectCast(libre.LocalEndpoint, IPEndPoint).Port
+        libre.Stop()
+    End Function
 
     Friend Function Recus() As String()
         Dim nouveaux = Path.Combine(Courrier, "new")
@@ -97,10 +102,7 @@ Public Class EnvoiTests
     <Fact>
     Sub Sans_serveur_ou_avec_un_champ_vide_rien_n_arrive()
         Dim avant = serveur.Recus()
-        Dim libre As New TcpListener(IPAddress.Loopback, 0)
-        libre.Start()
-        Environment.SetEnvironmentVariable("QUIZ_SMTP_PORT", DirectCast(libre.LocalEndpoint, IPEndPoint).Port.ToString())
-        libre.Stop()
+        Environment.SetEnvironmentVariable("QUIZ_SMTP_PORT", ServeurSmtp.PortLibre().ToString())
         Dim d = Dossier()
         Using f = Ouvert()
             Ouvrir(f, EcrireQuiz(d, "geo", "Géographie"))
