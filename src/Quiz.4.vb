@@ -361,7 +361,7 @@ Partial Public Class Quiz
             Dim Body As String = "email body text, if you are reading this from your gmail account, the program worked."
 
             Dim _UserName As String = "expediteur"
-            Dim _Password As String = "VOTRE_MOT_DE_PASSE"
+            Dim _Password As String = If(Environment.GetEnvironmentVariable("QUIZ_SMTP_PASSWORD"), "")
             Dim _Port As Integer = If(Environment.GetEnvironmentVariable("QUIZ_SMTP_PORT"), "587")
             Dim _Host As String = If(Environment.GetEnvironmentVariable("QUIZ_SMTP_HOST"), "smtp.gmail.com")
             Dim Attachments = New List(Of String)()

@@ -1,7 +1,8 @@
 """Stand-in for the mail server that Envoyer sends the quiz to (smtp.gmail.com:587 in the program):
 not the real service, only enough of one for the program to run here. Debian's aiosmtpd does the
 SMTP work. It listens on 127.0.0.1 at the port given, offers STARTTLS with the certificate given,
-takes the AUTH login, and stores each message it receives, whole, in the Maildir folder given.
+takes only the AUTH login whose password is QUIZ_SMTP_PASSWORD (empty when unset), and stores each
+message it receives, whole, in the Maildir folder given.
 
 Usage: serveur_smtp.py PORT MAILDIR CERT.pem KEY.pem (serveur-smtp.sh makes the certificate)."""
 import os
@@ -23,7 +24,8 @@ tls.set_ciphers("DEFAULT:@SECLEVEL=0")
 
 
 def connexion(server, session, envelope, mechanism, auth_data):
-    return AuthResult(success=True)
+    return AuthResult(success=auth_data.password == os.environ.get("QUIZ_SMTP_PASSWORD", "").encode(),
+                      handled=False)
 
 
 serveur = Controller(Mailbox(maildir), hostname="127.0.0.1", port=int(port), tls_context=tls,

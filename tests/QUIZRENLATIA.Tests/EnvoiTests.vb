@@ -5,7 +5,8 @@ Imports System.Text.RegularExpressions
 
 ''' <summary>
 ''' Lance le serveur SMTP de remplacement (stubs/serveur-smtp.sh) sur un port libre de 127.0.0.1
-''' pour les tests d'envoi, avec un dossier Maildir neuf, et l'arrête à la fin.
+''' pour les tests d'envoi, avec un dossier Maildir neuf et le mot de passe QUIZ_SMTP_PASSWORD que
+''' le programme lit aussi, et l'arrête à la fin.
 ''' </summary>
 Public Class ServeurSmtp
     Implements IDisposable
@@ -16,6 +17,7 @@ Public Class ServeurSmtp
 
     Public Sub New()
         Port = PortLibre()
+        Environment.SetEnvironmentVariable("QUIZ_SMTP_PASSWORD", "mot de passe des tests")
         Dim racine = AppDomain.CurrentDomain.BaseDirectory
         While Not Directory.Exists(Path.Combine(racine, "stubs")) : racine = Path.GetDirectoryName(racine.TrimEnd("/"c)) : End While
         serveur = Process.Start("bash", String.Join(" ", Path.Combine(racine, "stubs", "serveur-smtp.sh"), Port, Courrier))
