@@ -348,8 +348,11 @@ Partial Public Class Quiz
             ' confirmation box while sending.
             boutonenvoyerclicker = True
             MsgBox("Veuillez enregistrer le fichier .quiz svp", MsgBoxStyle.Information, "Le Faiseur de Quiz - 20/20 en Histoire-Géo")
+            ' A cancelled save dialog leaves the path empty, and then nothing is sent.
+            DataFileFullquiz = ""
             Sauvegarder_Click(sender, e)
             boutonenvoyerclicker = False
+            If DataFileFullquiz = "" Then Return
             MsgBox("Cliquez sur OK pour envoyer le quiz, ceci peut prendre quelques secondes, veuillez patienter svp !", MsgBoxStyle.Information, "Le Faiseur de Quiz - 20/20 en Histoire-Géo")
             ' Create new list
             Dim ToAddresses As New List(Of String)()

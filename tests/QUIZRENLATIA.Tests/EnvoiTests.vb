@@ -102,12 +102,17 @@ Public Class EnvoiTests
     End Sub
 
     <Fact>
-    Sub Sans_serveur_ou_avec_un_champ_vide_rien_n_arrive()
+    Sub Sans_serveur_sans_enregistrer_ou_avec_un_champ_vide_rien_n_arrive()
         Dim avant = serveur.Recus()
-        Environment.SetEnvironmentVariable("QUIZ_SMTP_PORT", ServeurSmtp.PortLibre().ToString())
         Dim d = Dossier()
         Using f = Ouvert()
             Ouvrir(f, EcrireQuiz(d, "geo", "Géographie"))
+            Assert.Equal({"Veuillez enregistrer le fichier .quiz svp"}, Envoyer(f, Nothing))
+        End Using
+
+        Environment.SetEnvironmentVariable("QUIZ_SMTP_PORT", ServeurSmtp.PortLibre().ToString())
+        Using f = Ouvert()
+            Ouvrir(f, Path.Combine(d, "geo.quiz"))
             Assert.StartsWith("Votre quiz n'a pas été correctement envoyé", Envoyer(f, Path.Combine(d, "envoi.quiz")).Last())
         End Using
 

@@ -5,8 +5,9 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Répond aux fenêtres modales du quiz comme un utilisateur : chaque boîte de fichier reçoit le
-''' nom suivant de la liste puis Open ou Save, chaque message est lu puis fermé par OK. Le minuteur
-''' tourne dans la boucle de la fenêtre modale, il doit donc être lancé avant le clic.
+''' nom suivant de la liste puis Open ou Save (Cancel pour Nothing), chaque message est lu puis
+''' fermé par OK. Le minuteur tourne dans la boucle de la fenêtre modale, il doit donc être lancé
+''' avant le clic.
 ''' </summary>
 Friend Class Repondeur
     Implements IDisposable
@@ -38,7 +39,9 @@ Friend Class Repondeur
             Messages.Add(CStr(texte.GetValue(d)))
             controles.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
         Else
-            controles.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = noms.Dequeue()
+            Dim nom = noms.Dequeue()
+            If nom Is Nothing Then controles.OfType(Of Button).First(Function(b) b.Text = "Cancel").PerformClick() : Return
+            controles.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = nom
             controles.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
         End If
     End Sub
