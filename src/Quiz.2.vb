@@ -62,9 +62,12 @@ Partial Public Class Quiz
                 ' "10-quiz.png".
                 If i < 10 Then pNameim = dirnim & Path.DirectorySeparatorChar & "0" & i.ToString & "-" & FileSansExtquiz & "." & imnameext(i) Else pNameim = dirnim & Path.DirectorySeparatorChar & i.ToString & "-" & FileSansExtquiz & "." & imnameext(i)
                 imname(i) = pNameim
+                ' A picture already in place, as when an opened quiz is saved under its own name, is
+                ' not copied onto itself, which would empty it. One that cannot be copied is skipped.
                 Try
-                    FileCopy(imfull(i), pNameim)
+                    If imfull(i) <> pNameim Then FileCopy(imfull(i), pNameim)
                 Catch ex4 As Exception
+                    Continue For
                 End Try
                 Dim bm As New Bitmap(pNameim)
                 ' The factor makes every picture 300 pixels wide and keeps its proportions, so

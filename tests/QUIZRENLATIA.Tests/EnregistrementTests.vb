@@ -30,6 +30,18 @@ Public Class EnregistrementTests
             Assert.Equal(New Size(300, 200), a.Size)
             Assert.Equal(New Size(300, 600), b.Size)
         End Using
+
+        ' Rouvert puis enregistré sous son propre nom, le quiz garde ses images.
+        Using f = Ouvert()
+            Ouvrir(f, Path.Combine(d, "quiz.quiz"))
+            Using r As New Repondeur(Path.Combine(d, "quiz.quiz"))
+                f.Sauvegarder.PerformClick()
+                Assert.Equal("Le quiz a été sauvegardé", r.Messages.Last())
+            End Using
+        End Using
+        Using a As New Bitmap(Path.Combine(d, "quiz_images", "01-quiz.png"))
+            Assert.Equal(New Size(300, 200), a.Size)
+        End Using
     End Sub
 
     <Fact>

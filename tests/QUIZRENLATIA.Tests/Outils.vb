@@ -42,7 +42,9 @@ Friend Class Repondeur
             Dim nom = noms.Dequeue()
             If nom Is Nothing Then controles.OfType(Of Button).First(Function(b) b.Text = "Cancel").PerformClick() : Return
             controles.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = nom
-            controles.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+            ' Après le tic, car Mono ne relance pas un minuteur occupé et Save peut ouvrir la question
+            ' « already exists ».
+            d.BeginInvoke(New Action(AddressOf controles.OfType(Of Button).First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick))
         End If
     End Sub
 
