@@ -27,8 +27,13 @@ Partial Public Class Quiz
 
         End Select
         ' Val gives 0 for a non-numeric line. A value outside the control's Minimum..Maximum range
-        ' makes NumericUpDown throw.
-        NUD_classe.Value = Val(reader.ReadLine)
+        ' makes NumericUpDown throw, and the file is closed before the error goes on.
+        Try
+            NUD_classe.Value = Val(reader.ReadLine)
+        Catch ex As ArgumentOutOfRangeException
+            reader.Close()
+            Throw
+        End Try
         TB_Titre.Text = reader.ReadLine()
         TB_Q1.Text = reader.ReadLine()
         TB_Q2.Text = reader.ReadLine()
@@ -247,21 +252,28 @@ Partial Public Class Quiz
         For o = 1 To 10 Step 1
             imname(o) = "" + DirName + Path.DirectorySeparatorChar + FileSansExt + "_images" + Path.DirectorySeparatorChar + imnameseul(o) + ""
             imfull(o) = imname(o)
-            ' The rebuilt path is never empty, so every slot is marked as having an image.
+            ' The rebuilt path is never empty, so every slot is marked as having an image until its
+            ' picture fails to load below.
             If imfull(o) <> "" Then
                 imquiz(o) = True
             End If
         Next
         reader.Close()
         dir = "" + DirName + Path.DirectorySeparatorChar + FileSansExt + "_images"
-        ' A missing or unreadable image is silently skipped and leaves the previous picture in
-        ' place. Image.FromFile keeps the file locked until the image is disposed.
+        ' Image.FromFile keeps the file locked until the image is disposed, so the previous quiz's
+        ' pictures are released first. A missing or unreadable image leaves the logo, as at start,
+        ' and its slot is marked as having no image.
+        For Each PB As PictureBox In {PB_Q1, PB_Q2, PB_Q3, PB_Q4, PB_Q5, PB_Q6, PB_Q7, PB_Q8, PB_Q9, PB_Q10}
+            PB.BackgroundImage.Dispose()
+            PB.BackgroundImage = My.Resources.Resources.logorenlatia
+        Next
         Try
             If (imname(1)) = "" Then
             Else
                 PB_Q1.BackgroundImage = Image.FromFile(imname(1))
             End If
         Catch ex As Exception
+            imquiz(1) = False
         End Try
 
 
@@ -271,6 +283,7 @@ Partial Public Class Quiz
                 PB_Q2.BackgroundImage = Image.FromFile(imname(2))
             End If
         Catch ex As Exception
+            imquiz(2) = False
         End Try
 
 
@@ -280,6 +293,7 @@ Partial Public Class Quiz
                 PB_Q3.BackgroundImage = Image.FromFile(imname(3))
             End If
         Catch ex As Exception
+            imquiz(3) = False
         End Try
 
         Try
@@ -288,6 +302,7 @@ Partial Public Class Quiz
                 PB_Q4.BackgroundImage = Image.FromFile(imname(4))
             End If
         Catch ex As Exception
+            imquiz(4) = False
         End Try
 
         Try
@@ -296,6 +311,7 @@ Partial Public Class Quiz
                 PB_Q5.BackgroundImage = Image.FromFile(imname(5))
             End If
         Catch ex As Exception
+            imquiz(5) = False
         End Try
 
         Try
@@ -304,6 +320,7 @@ Partial Public Class Quiz
                 PB_Q6.BackgroundImage = Image.FromFile(imname(6))
             End If
         Catch ex As Exception
+            imquiz(6) = False
         End Try
 
         Try
@@ -312,6 +329,7 @@ Partial Public Class Quiz
                 PB_Q7.BackgroundImage = Image.FromFile(imname(7))
             End If
         Catch ex As Exception
+            imquiz(7) = False
         End Try
 
         Try
@@ -320,6 +338,7 @@ Partial Public Class Quiz
                 PB_Q8.BackgroundImage = Image.FromFile(imname(8))
             End If
         Catch ex As Exception
+            imquiz(8) = False
         End Try
 
         Try
@@ -328,6 +347,7 @@ Partial Public Class Quiz
                 PB_Q9.BackgroundImage = Image.FromFile(imname(9))
             End If
         Catch ex As Exception
+            imquiz(9) = False
         End Try
 
         Try
@@ -336,6 +356,7 @@ Partial Public Class Quiz
                 PB_Q10.BackgroundImage = Image.FromFile(imname(10))
             End If
         Catch ex As Exception
+            imquiz(10) = False
         End Try
 
 
