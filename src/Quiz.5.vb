@@ -62,11 +62,10 @@ Partial Public Class Quiz
 
         'Create the message instance 
         Dim Message As New MailMessage
+        'Create the SMTP client instance 
+        Dim SMTP As New SmtpClient
 
         Try
-            'Create the SMTP client instance 
-            Dim SMTP As New SmtpClient
-
             'Add our attachments to the message
             If Attachments IsNot Nothing Then
                 For Each File As String In Attachments
@@ -104,26 +103,26 @@ Partial Public Class Quiz
             ' Send. Send is synchronous, so the form stays frozen until the server answers or the
             ' client Timeout (100 seconds by default) runs out.
             SMTP.Send(Message)
-            ' Disposing the message also releases the attachment files it holds open. Every return
-            ' path does this, so the quiz and image files can be moved or rewritten afterwards.
-            Message.Dispose()
             ' Returned text is for display and is not a status code. Callers that need to know the
             ' outcome must compare against these strings.
             Return "Votre quiz a été correctement envoyé, merci, il sera en ligne prochainemant après validation"
 
             'Handle the exceptions if the "try" block fails 
         Catch ex As Net.Mail.SmtpException
-            Message.Dispose()
             ' Failure text asks the user to send the .quiz file and the images by hand.
             Return "Votre quiz n'a pas été correctement envoyé, envoyé le fichier, .quiz ainsi que les images à contact@quiz-site.example manuellement"
         Catch ex As ArgumentOutOfRangeException
             ' Port setter raises this when Port is zero or negative.
-            Message.Dispose()
             Return "Votre quiz n'a pas été correctement envoyé, envoyé le fichier, .quiz ainsi que les images à contact@quiz-site.example manuellement"
         Catch ex As InvalidOperationException
             ' Send raises this when, among other cases, Host is empty.
-            Message.Dispose()
             Return "Votre quiz n'a pas été correctement envoyé, envoyé le fichier, .quiz ainsi que les images à contact@quiz-site.example manuellement"
+        Finally
+            ' Disposing the message also releases the attachment files it holds open, and disposing
+            ' the client closes its connection. This runs on every path, an uncaught exception
+            ' included, so the quiz and image files can be moved or rewritten afterwards.
+            Message.Dispose()
+            SMTP.Dispose()
         End Try
     End Function
 
@@ -137,7 +136,7 @@ Partial Public Class Quiz
         ' array, and the output is then just a gzip header and trailer.
         Try
             'Ouverture du fichier à compresser en lecture
-            Dim fichierSource As IO.FileStream = New IO.FileStream(cheminSource, IO.FileMode.Open)
+            Dim fichierSource As IO.FileStream = New IO.FileStream(cheminSource, IO.FileMode.Open, IO.FileAccess.Read)
 
             'Création d'un tableau de byte de la même dimension que le fichier source
             Dim tableauByte(fichierSource.Length - 1) As Byte
