@@ -336,14 +336,14 @@ Partial Public Class Quiz
         End If
     End Sub
 
-    Private Sub Button1_MouseHover(sender As Object, e As System.EventArgs) Handles Btn_Envoyer.MouseHover
+    Private Sub Btn_Envoyer_MouseHover(sender As Object, e As System.EventArgs) Handles Btn_Envoyer.MouseHover
         ' MouseHover fires only after the pointer has rested on the button, not on entry, so the
         ' highlight appears with a short delay. The first argument of FromArgb is alpha: 255 is
         ' opaque.
         Btn_Envoyer.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(58, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(158, Byte), Integer))
     End Sub
 
-    Private Sub Button1_MouseLeave(sender As Object, e As System.EventArgs) Handles Btn_Envoyer.MouseLeave
+    Private Sub Btn_Envoyer_MouseLeave(sender As Object, e As System.EventArgs) Handles Btn_Envoyer.MouseLeave
         ' Alpha 128 lets the background show through about half-way. This is the resting look
         ' restored on leave.
         Btn_Envoyer.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(78, Byte), Integer), CType(CType(78, Byte), Integer), CType(CType(78, Byte), Integer))
