@@ -92,11 +92,11 @@ Partial Public Class Quiz
                 ' match alike.
                 format = ImageFormat.Jpeg
 
-                If pNameim.ToString.ToUpper.EndsWith("JPG") Or pNameim.ToString.ToUpper.EndsWith("JPEG") Then format = ImageFormat.Jpeg
-                If pNameim.ToString.ToUpper.EndsWith("BMP") Then format = ImageFormat.Bmp
-                If pNameim.ToString.ToUpper.EndsWith("PNG") Then format = ImageFormat.Png
-                If pNameim.ToString.ToUpper.EndsWith("GIF") Then format = ImageFormat.Gif
-                If pNameim.ToString.ToUpper.EndsWith("TIF") Or pNameim.ToString.ToUpper.EndsWith("TIFF") Then format = ImageFormat.Tiff
+                If pNameim.ToUpper.EndsWith("JPG") Or pNameim.ToUpper.EndsWith("JPEG") Then format = ImageFormat.Jpeg
+                If pNameim.ToUpper.EndsWith("BMP") Then format = ImageFormat.Bmp
+                If pNameim.ToUpper.EndsWith("PNG") Then format = ImageFormat.Png
+                If pNameim.ToUpper.EndsWith("GIF") Then format = ImageFormat.Gif
+                If pNameim.ToUpper.EndsWith("TIF") Or pNameim.ToUpper.EndsWith("TIFF") Then format = ImageFormat.Tiff
 
                 ' A failed save is ignored and the loop goes on with the next question.
                 Try

@@ -340,37 +340,37 @@ Partial Public Class Quiz
         ' MouseHover fires only after the pointer has rested on the button, not on entry, so the
         ' highlight appears with a short delay. The first argument of FromArgb is alpha: 255 is
         ' opaque.
-        Btn_Envoyer.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(58, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(158, Byte), Integer))
+        Btn_Envoyer.BackColor = Color.FromArgb(255, 58, 197, 158)
     End Sub
 
     Private Sub Btn_Envoyer_MouseLeave(sender As Object, e As System.EventArgs) Handles Btn_Envoyer.MouseLeave
         ' Alpha 128 lets the background show through about half-way. This is the resting look
         ' restored on leave.
-        Btn_Envoyer.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(78, Byte), Integer), CType(CType(78, Byte), Integer), CType(CType(78, Byte), Integer))
+        Btn_Envoyer.BackColor = Color.FromArgb(128, 78, 78, 78)
     End Sub
 
     Private Sub btn_html_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_html.MouseHover
-        btn_html.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(58, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(158, Byte), Integer))
+        btn_html.BackColor = Color.FromArgb(255, 58, 197, 158)
     End Sub
 
     Private Sub btn_html_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_html.MouseLeave
-        btn_html.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(78, Byte), Integer), CType(CType(78, Byte), Integer), CType(CType(78, Byte), Integer))
+        btn_html.BackColor = Color.FromArgb(128, 78, 78, 78)
     End Sub
 
     Private Sub Sauvegarder_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sauvegarder.MouseHover
-        Sauvegarder.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(58, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(158, Byte), Integer))
+        Sauvegarder.BackColor = Color.FromArgb(255, 58, 197, 158)
     End Sub
 
     Private Sub Sauvegarder_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Sauvegarder.MouseLeave
-        Sauvegarder.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(78, Byte), Integer), CType(CType(78, Byte), Integer), CType(CType(78, Byte), Integer))
+        Sauvegarder.BackColor = Color.FromArgb(128, 78, 78, 78)
     End Sub
 
     Private Sub btn_load_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_load.MouseHover
-        btn_load.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(58, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(158, Byte), Integer))
+        btn_load.BackColor = Color.FromArgb(255, 58, 197, 158)
     End Sub
 
     Private Sub btn_load_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn_load.MouseLeave
-        btn_load.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(78, Byte), Integer), CType(CType(78, Byte), Integer), CType(CType(78, Byte), Integer))
+        btn_load.BackColor = Color.FromArgb(128, 78, 78, 78)
     End Sub
 
     Private Sub RBQ1_1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBQ1_1.CheckedChanged
@@ -378,34 +378,34 @@ Partial Public Class Quiz
             ' CheckedChanged fires for both the button being checked and the one being unchecked
             ' in the same group. One handler per button therefore turns the chosen answer green
             ' and sets the others back to GhostWhite.
-            TB_Q1R1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(8, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(158, Byte), Integer))
+            TB_Q1R1.ForeColor = Color.FromArgb(255, 8, 197, 158)
         Else
-            TB_Q1R1.ForeColor = System.Drawing.Color.GhostWhite
+            TB_Q1R1.ForeColor = Color.GhostWhite
 
         End If
     End Sub
 
     Private Sub RBQ1_2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBQ1_2.CheckedChanged
         If RBQ1_2.Checked = True Then
-            TB_Q1R2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(8, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(158, Byte), Integer))
+            TB_Q1R2.ForeColor = Color.FromArgb(255, 8, 197, 158)
         Else
-            TB_Q1R2.ForeColor = System.Drawing.Color.GhostWhite
+            TB_Q1R2.ForeColor = Color.GhostWhite
         End If
     End Sub
 
     Private Sub RBQ1_3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBQ1_3.CheckedChanged
         If RBQ1_3.Checked = True Then
-            TB_Q1R3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(8, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(158, Byte), Integer))
+            TB_Q1R3.ForeColor = Color.FromArgb(255, 8, 197, 158)
         Else
-            TB_Q1R3.ForeColor = System.Drawing.Color.GhostWhite
+            TB_Q1R3.ForeColor = Color.GhostWhite
         End If
     End Sub
 
     Private Sub RBQ1_4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBQ1_4.CheckedChanged
         If RBQ1_4.Checked = True Then
-            TB_Q1R4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(8, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(158, Byte), Integer))
+            TB_Q1R4.ForeColor = Color.FromArgb(255, 8, 197, 158)
         Else
-            TB_Q1R4.ForeColor = System.Drawing.Color.GhostWhite
+            TB_Q1R4.ForeColor = Color.GhostWhite
         End If
     End Sub
 
@@ -416,40 +416,40 @@ Partial Public Class Quiz
     ''' </summary>
     Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         If RadioButton4.Checked = True Then
-            TB_Q2R1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(8, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(158, Byte), Integer))
+            TB_Q2R1.ForeColor = Color.FromArgb(255, 8, 197, 158)
         Else
-            TB_Q2R1.ForeColor = System.Drawing.Color.GhostWhite
+            TB_Q2R1.ForeColor = Color.GhostWhite
         End If
     End Sub
 
     Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         If RadioButton3.Checked = True Then
-            TB_Q2R2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(8, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(158, Byte), Integer))
+            TB_Q2R2.ForeColor = Color.FromArgb(255, 8, 197, 158)
         Else
-            TB_Q2R2.ForeColor = System.Drawing.Color.GhostWhite
+            TB_Q2R2.ForeColor = Color.GhostWhite
         End If
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         If RadioButton2.Checked = True Then
-            TB_Q2R3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(8, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(158, Byte), Integer))
+            TB_Q2R3.ForeColor = Color.FromArgb(255, 8, 197, 158)
         Else
-            TB_Q2R3.ForeColor = System.Drawing.Color.GhostWhite
+            TB_Q2R3.ForeColor = Color.GhostWhite
         End If
     End Sub
 
     Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         If RadioButton1.Checked = True Then
-            TB_Q2R4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(8, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(158, Byte), Integer))
+            TB_Q2R4.ForeColor = Color.FromArgb(255, 8, 197, 158)
         Else
-            TB_Q2R4.ForeColor = System.Drawing.Color.GhostWhite
+            TB_Q2R4.ForeColor = Color.GhostWhite
         End If
     End Sub
 
     Private Sub RadioButton8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.CheckedChanged
         If RadioButton8.Checked = True Then
-            ' Same colour as the CType form above: alpha 255, red 8, green 197, blue 158. The
-            ' green used for the correct answer differs from the hover colour, which has red 58.
+            ' Alpha 255, red 8, green 197, blue 158: the green used for the correct answer differs
+            ' from the hover colour, which has red 58.
             TB_Q3R1.ForeColor = Color.FromArgb(255, 8, 197, 158)
         Else
             TB_Q3R1.ForeColor = Color.GhostWhite
