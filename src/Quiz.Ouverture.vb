@@ -6,7 +6,6 @@ Partial Public Class Quiz
 
 
     Private Sub reiquiz()
-        Dim dir As String
         Dim reader As System.IO.StreamReader = New System.IO.StreamReader(DataFileFull)
         TB_NOM.Text = reader.ReadLine
         TB_ETAB.Text = reader.ReadLine
@@ -250,7 +249,7 @@ Partial Public Class Quiz
         ' Images are always taken from the "_images" folder beside the quiz file. For example,
         ' "D:\q\test.quiz" with the name "a.jpg" gives "D:\q\test_images\a.jpg".
         For o = 1 To 10 Step 1
-            imname(o) = "" + DirName + Path.DirectorySeparatorChar + FileSansExt + "_images" + Path.DirectorySeparatorChar + imnameseul(o) + ""
+            imname(o) = DirName + Path.DirectorySeparatorChar + FileSansExt + "_images" + Path.DirectorySeparatorChar + imnameseul(o)
             imfull(o) = imname(o)
             ' The rebuilt path is never empty, so every slot is marked as having an image until its
             ' picture fails to load below.
@@ -259,7 +258,6 @@ Partial Public Class Quiz
             End If
         Next
         reader.Close()
-        dir = "" + DirName + Path.DirectorySeparatorChar + FileSansExt + "_images"
         ' Image.FromFile keeps the file locked until the image is disposed, so the previous quiz's
         ' pictures are released first. A missing or unreadable image leaves the logo, as at start,
         ' and its slot is marked as having no image.
@@ -389,22 +387,19 @@ Partial Public Class Quiz
             Dim _Port As Integer = If(Environment.GetEnvironmentVariable("QUIZ_SMTP_PORT"), "587")
             Dim _Host As String = If(Environment.GetEnvironmentVariable("QUIZ_SMTP_HOST"), "smtp.gmail.com")
             Dim Attachments = New List(Of String)()
-            ' Each slot is added and then overwritten. Index 0 is the saved quiz file and indexes
-            ' 1–10 match images 1–10, for 11 attachments in all.
-            Attachments.Add(0)
-            Attachments(0) = DataFileFullquiz
+            ' Index 0 is the saved quiz file and indexes 1–10 match images 1–10, for 11
+            ' attachments in all.
+            Attachments.Add(DataFileFullquiz)
             Dim i As Integer
             For i = 1 To 10 Step 1
-                Attachments.Add(i)
-                Attachments(i) = imname(i)
+                Attachments.Add(imname(i))
             Next
             Subject = TB_NOM.Text + " - Quiz 20/20 en Histoire-Géo"
             ' Text fields are escaped with transstring before they go into the body.
-            Body = "" + transstring(TB_Titre.Text) _
+            Body = transstring(TB_Titre.Text) _
                 + vbNewLine + transstring(TB_NOM.Text) _
                 + vbNewLine + transstring(TB_ETAB.Text) _
-                + vbNewLine + transstring(TB_VILLE.Text) _
-                + ""
+                + vbNewLine + transstring(TB_VILLE.Text)
             MsgBox(SendEmail(ToAddresses, fromAddress, Subject, Body, _UserName, _Password, _Host, _Port, Attachments), MsgBoxStyle.Information, "Le Faiseur de Quiz - 20/20 en Histoire-Géo")
 
         Else
