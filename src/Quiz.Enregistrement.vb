@@ -66,15 +66,15 @@ Partial Public Class Quiz
                 ' not copied onto itself, which would empty it. One that cannot be copied is skipped.
                 Try
                     If imfull(i) <> pNameim Then FileCopy(imfull(i), pNameim)
-                Catch ex4 As Exception
+                Catch ex As Exception
                     Continue For
                 End Try
                 Dim bm As New Bitmap(pNameim)
                 ' The factor makes every picture 300 pixels wide and keeps its proportions, so
                 ' small pictures are enlarged. A 1200x900 picture gives 0.25 and 300x225, while a
                 ' 150x100 one gives 2 and 300x200.
-                Dim requiredWidth As Single = CSng(300 / bm.Width)
-                Dim kwidth As Integer = CInt(bm.Width * requiredWidth), kheight As Integer = CInt(bm.Height * requiredWidth)
+                Dim facteur As Single = CSng(300 / bm.Width)
+                Dim kwidth As Integer = CInt(bm.Width * facteur), kheight As Integer = CInt(bm.Height * facteur)
                 Dim RetFi As New Bitmap(kwidth, kheight)
                 Dim Gm As Graphics = Graphics.FromImage(RetFi)
                 Gm.InterpolationMode = InterpolationMode.HighQualityBicubic
@@ -101,7 +101,7 @@ Partial Public Class Quiz
                 ' A failed save is ignored and the loop goes on with the next question.
                 Try
                     RetFi.Save(pNameim, format)
-                Catch ex4 As Exception
+                Catch ex As Exception
                 End Try
                 RetFi.Dispose()
             End If

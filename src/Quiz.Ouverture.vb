@@ -493,39 +493,39 @@ Partial Public Class Quiz
     ''' Nothing throws on .Length.
     ''' </summary>
     Private Function transstring(ByRef lastring As String) As String
-        Dim letextetranstring As Char
+        Dim lecaractere As Char
         Dim new_string As String = ""
         Dim s As Integer
         For s = 1 To lastring.Length
             ' Mid returns up to s+1 characters, but assigning them to a Char keeps only the first,
             ' so each pass handles exactly the character at position s.
-            letextetranstring = Mid(lastring, s, s + 1)
-            If letextetranstring = "é" Then
+            lecaractere = Mid(lastring, s, s + 1)
+            If lecaractere = "é" Then
                 new_string = new_string & "&#233"
-            ElseIf letextetranstring = "è" Then
+            ElseIf lecaractere = "è" Then
                 new_string = new_string & "&#232"
-            ElseIf letextetranstring = "ê" Then
+            ElseIf lecaractere = "ê" Then
                 new_string = new_string & "&#234"
-            ElseIf letextetranstring = "ë" Then
+            ElseIf lecaractere = "ë" Then
                 new_string = new_string & "&#235"
-            ElseIf letextetranstring = "à" Then
+            ElseIf lecaractere = "à" Then
                 new_string = new_string & "&#224"
-            ElseIf letextetranstring = "â" Then
+            ElseIf lecaractere = "â" Then
                 new_string = new_string & "&#226"
-            ElseIf letextetranstring = "ç" Then
+            ElseIf lecaractere = "ç" Then
                 new_string = new_string & "&#231"
-            ElseIf letextetranstring = "ù" Then
+            ElseIf lecaractere = "ù" Then
                 new_string = new_string & "&#249"
-            ElseIf letextetranstring = "î" Then
+            ElseIf lecaractere = "î" Then
                 new_string = new_string & "&#238"
-            ElseIf letextetranstring = "ï" Then
+            ElseIf lecaractere = "ï" Then
                 new_string = new_string & "&#239"
-            ElseIf letextetranstring = "'" Then
+            ElseIf lecaractere = "'" Then
                 new_string = new_string & "&#39"
-            ElseIf letextetranstring = "ö" Then
+            ElseIf lecaractere = "ö" Then
                 new_string = new_string & "&#246"
             Else
-                new_string = new_string & letextetranstring
+                new_string = new_string & lecaractere
 
             End If
 
